@@ -347,6 +347,15 @@ Public Class MainForm
     End Sub
 
     Private Sub GenHash()
+        'Convert inputs to
+        'Lowercase
+        If rbTextInputLowerCase.Checked = True Then
+            txtInput.Text = txtInput.Text.ToLower()
+        'Uppercase
+        ElseIf rbTextInputUpperCase.Checked = True Then
+            Me.txtInput.Text = txtInput.Text.ToUpper()
+        End If
+
         Dim strInput As String = txtInput.Text.Trim
         Dim myHash As String = ""
 
@@ -375,15 +384,6 @@ Public Class MainForm
                 'SHA-512
                 If rbTextSHA512.Checked = True Then
                     myHash = FindSHA512(strInput)
-                End If
-
-                'Convert inputs to
-                'Lowercase
-                If rbTextInputLowerCase.Checked = True Then
-                    txtInput.Text = txtInput.Text.ToLower()
-                'Uppercase
-                ElseIf rbTextInputUpperCase.Checked = True Then
-                    Me.txtInput.Text = txtInput.Text.ToUpper()
                 End If
 
                 'Lowercase or Uppercase for hashes
