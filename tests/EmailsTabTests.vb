@@ -52,7 +52,8 @@ Public Class EmailsTabTests
             Assert.Equal(FolderMessage, driver.Messages.Last())
             Assert.Equal("", form.txtFile.Text)
             driver.Drop(driver.WriteShortcut("folder.lnk", driver.Folder))
-            Assert.Equal({FolderMessage, FolderMessage}, driver.Messages.Skip(1))
+            driver.Drop(driver.WriteShortcut("nowhere.lnk", ""))
+            Assert.Equal({FolderMessage, FolderMessage, FolderMessage}, driver.Messages.Skip(1))
         End Using
     End Sub
 

@@ -21,7 +21,7 @@ Public Class MainForm
                 Dim TheLink As ShellAutomation.IShortcut
                 TheLink = TheShell.CreateShortcut(myPath)
                 myPath = TheLink.TargetPath ' Saves the target we should search
-                fileExt = myPath.Substring((myPath.Length - 3), 3) 'Let's get the fileextension from a shortcut if possible
+                fileExt = myPath.Substring(Math.Max(myPath.Length - 3, 0)) 'Let's get the fileextension from a shortcut if possible
         End Select
 
         If System.IO.Directory.Exists(myPath) Or myPath = vbNullString Then
@@ -53,10 +53,12 @@ Public Class MainForm
         Dim SaveFile As New System.Windows.Forms.SaveFileDialog
         SaveFile.Filter = "Text Files (*.txt)|*.txt"
         SaveFile.FileName = "hes_output"
+        Dim objReader As System.IO.StreamReader = Nothing
+        Dim objWriter As System.IO.StreamWriter = Nothing
         Try
             If SaveFile.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                Dim objReader As New System.IO.StreamReader(txtFile.Text)
-                Dim objWriter As New System.IO.StreamWriter(SaveFile.FileName)
+                objReader = New System.IO.StreamReader(txtFile.Text)
+                objWriter = New System.IO.StreamWriter(SaveFile.FileName)
                 Dim strOutput As String = ""
 
                 'MD5
@@ -155,6 +157,9 @@ Public Class MainForm
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
     End Sub
 
