@@ -402,11 +402,11 @@ Public Class MainForm
         txtHash.Text = myHash
     End Sub
 
-    Private Sub btnLink1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWebsite.LinkClicked
+    Private Sub lnkWebsite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWebsite.LinkClicked
         System.Diagnostics.Process.Start("http://www.belvolin.com")
     End Sub
 
-    Private Sub btnLink2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkProVersion.LinkClicked
+    Private Sub lnkProVersion_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkProVersion.LinkClicked
         System.Diagnostics.Process.Start("http://www.belvolin.com/index.php?page=ProVersion")
     End Sub
 End Class
