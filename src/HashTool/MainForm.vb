@@ -340,9 +340,9 @@ Public Class MainForm
     End Sub
 
     Private Sub txtInput_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInput.TextChanged
-        Dim ss As Integer = txtInput.SelectionStart
+        Dim selectionStart As Integer = txtInput.SelectionStart
         GenHash()
-        txtInput.Select(ss, 0)
+        txtInput.Select(selectionStart, 0)
     End Sub
 
     Private Sub rbTextOutput_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbTextMD5.CheckedChanged, rbTextOutputUpperCase.CheckedChanged, _
